@@ -15,4 +15,18 @@ Public Class FPrnt
 
     End Sub
 
+    ''' <summary>
+    ''' Empties TmpSijil, then copies into it the register entries of the clients whose CIN, not
+    ''' empty, stands in a number of entries that fits nombre, for example "> 1". FCH and FCO call
+    ''' it before this form's Load shows TmpSijil.
+    ''' </summary>
+    Protected Sub RemplirTmpSijil(ByVal nombre As String)
+        connect()
+        cmd1 = New OleDb.OleDbCommand("delete from TmpSijil", cnx)
+        cmd1.ExecuteNonQuery()
+        sql = "insert into TmpSijil select * from Sijil where CIN in (select CIN from Sijil where CIN <> '' group by CIN having count(*) " & nombre & ")"
+        cmd1 = New OleDb.OleDbCommand(sql, cnx)
+        cmd1.ExecuteNonQuery()
+    End Sub
+
 End Class

@@ -1,0 +1,42 @@
+Public Class FajoutTests
+
+    <Fact>
+    Public Sub UneEntreeAchatEtUneVente_SontEnregistrees()
+        Nouvelle("Sijil.mdb", "Sijil.sql")
+        Montrer(Sijil.My.MyProject.Forms.Fmenu)
+        Sijil.My.MyProject.Forms.Fmenu.تسجيلToolStripMenuItem.PerformClick()
+        Dim f = Sijil.My.MyProject.Forms.Fajout
+        Montrer(f)
+        Assert.Equal("1", f.TNum.Text)
+        Assert.Equal(Today, DateValue(f.TDate.Text))
+        f.TNom.Text = "BENALI AHMED"
+        f.TCIN.Text = "AB123"
+        f.TNatureB.Text = "Tourisme"
+        f.TMontant.Text = "1500.5"
+        Assert.Contains("c'est enregistré !", Messages(Sub() f.Button1.PerformClick()))
+        Montrer(f)
+        Assert.Equal("2", f.TNum.Text)
+        f.RBvente.Checked = True
+        f.TNom.Text = "ZAHRA"
+        f.TCIN.Text = "CD456"
+        f.TNatureB.Text = "Voyage"
+        f.TMontant.Text = "300"
+        Messages(Sub() f.Button1.PerformClick())
+        Dim t = Lire("Sijil.mdb", "select Ordre, DateO, Nom, Montant, Nature, CodeNat, CIN from Sijil order by Ordre")
+        Assert.Equal(2, t.Rows.Count)
+        Assert.Equal({1L, Today, "BENALI AHMED", 1500.5, "Tourisme", "A", "AB123"}, t.Rows(0).ItemArray)
+        Assert.Equal({2L, Today, "ZAHRA", 300.0, "Voyage", "V", "CD456"}, t.Rows(1).ItemArray)
+        Assert.Equal(2L, Lire("Sijil.mdb", "select NbreS from Bureau").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub SansNom_RienNEstEnregistre()
+        Nouvelle("Sijil.mdb", "Sijil.sql")
+        Dim f = Sijil.My.MyProject.Forms.Fajout
+        Montrer(f)
+        f.TMontant.Text = "300"
+        Assert.Empty(Messages(Sub() f.Button1.PerformClick()))
+        Assert.Equal(0, Lire("Sijil.mdb", "select * from Sijil").Rows.Count)
+        Assert.Equal(0L, Lire("Sijil.mdb", "select NbreS from Bureau").Rows(0)(0))
+    End Sub
+End Class
