@@ -3,7 +3,11 @@ Imports System.Data.OleDb
 Public Class FConsult
 
     Private Sub FConsult_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono a bound grid loses the rows that a Fill brings into an empty table, and adds a
+        ' blank one: the grid is unbound while the table fills.
+        Me.SijilDataGridView.DataSource = Nothing
         Me.SijilTableAdapter.Fill(Me.SijilDataSet.Sijil)
+        Me.SijilDataGridView.DataSource = Me.SijilBindingSource
 
     End Sub
 

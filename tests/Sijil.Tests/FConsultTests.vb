@@ -1,0 +1,31 @@
+Public Class FConsultTests
+
+    <Fact>
+    Public Sub Enregistrer_EcritLesModificationsEtRenumerote()
+        Nouvelle("Sijil.mdb", "Sijil.sql")
+        For Each nom In {"ALAMI", "BENNANI", "CHAKIR"}
+            Executer("Sijil.mdb", "insert into Sijil (Ordre, DateO, Nom, Montant) values (5, @p0, @p1, 100)", Today, nom)
+        Next
+        Montrer(Sijil.My.MyProject.Forms.Fmenu)
+        Sijil.My.MyProject.Forms.Fmenu.معاينةToolStripMenuItem.PerformClick()
+        Dim f = Sijil.My.MyProject.Forms.FConsult
+        Dim grille = f.SijilDataGridView
+        Application.DoEvents()
+        Assert.Equal({"ALAMI", "BENNANI", "CHAKIR", Nothing}, From r In grille.Rows.Cast(Of DataGridViewRow)() Select r.Cells(6).Value)
+        ' What a user does: click a cell and type, select a row and delete it, add a row and type in it.
+        grille.CurrentCell = grille.Rows(2).Cells(6)
+        grille.CurrentCell.Value = "CHAKIR SAID"
+        grille.CurrentCell = grille.Rows(0).Cells(6)
+        f.BindingNavigatorDeleteItem.PerformClick()
+        f.BindingNavigatorAddNewItem.PerformClick()
+        grille.CurrentCell = grille.Rows(2).Cells(6)
+        grille.CurrentCell.Value = "DRISSI"
+        f.SijilBindingNavigatorSaveItem.PerformClick()
+        Assert.False(f.Visible)
+        Dim t = Lire("Sijil.mdb", "select Ordre, Nom from Sijil order by Ordre")
+        Assert.Equal({"1 BENNANI", "2 CHAKIR SAID", "3 DRISSI"}, From r In t.Rows.Cast(Of DataRow)() Select r(0) & " " & r(1))
+        Assert.Equal(3L, Lire("Sijil.mdb", "select NbreS from Bureau").Rows(0)(0))
+        Montrer(Sijil.My.MyProject.Forms.Fajout)
+        Assert.Equal("4", Sijil.My.MyProject.Forms.Fajout.TNum.Text)
+    End Sub
+End Class
