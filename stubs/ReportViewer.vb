@@ -17,7 +17,7 @@ Namespace Global.Microsoft.Reporting.WinForms
         Inherits UserControl
 
         Public ReadOnly Property LocalReport As New LocalReport()
-        Private ReadOnly grille As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True}
+        Private ReadOnly grille As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False}
 
         Public Sub New()
             Controls.Add(grille)
