@@ -98,6 +98,8 @@ Public Class Fajout
             dts1.Clear()
             ' message d'information
             MsgBox("c'est enregistré !")
+            ' Under Mono the form gets no Activated when the message closes: propose the next entry here.
+            Fajout_Activated(Me, EventArgs.Empty)
         End If
 
     End Sub

@@ -14,8 +14,8 @@ Public Class FajoutTests
         f.TNatureB.Text = "Tourisme"
         f.TMontant.Text = "1500.5"
         Assert.Contains("c'est enregistré !", Messages(Sub() f.Button1.PerformClick()))
-        Montrer(f)
-        Assert.Equal("2", f.TNum.Text)
+        ' The message closed, no Activated in between: the form proposes the next entry itself.
+        Assert.Equal({"2", "", "", "", ""}, {f.TNum.Text, f.TNom.Text, f.TCIN.Text, f.TNatureB.Text, f.TMontant.Text})
         f.RBvente.Checked = True
         f.TNom.Text = "ZAHRA"
         f.TCIN.Text = "CD456"
