@@ -8,6 +8,8 @@ Public Class FConsult
         Me.SijilDataGridView.DataSource = Nothing
         Me.SijilTableAdapter.Fill(Me.SijilDataSet.Sijil)
         Me.SijilDataGridView.DataSource = Me.SijilBindingSource
+        ' Mono's grid crashes or adds blank rows from its starred new row: rows come from the navigator's add button.
+        Me.SijilDataGridView.AllowUserToAddRows = False
 
     End Sub
 

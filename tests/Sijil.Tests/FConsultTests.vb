@@ -11,7 +11,7 @@ Public Class FConsultTests
         Dim f = Sijil.My.MyProject.Forms.FConsult
         Dim grille = f.SijilDataGridView
         Application.DoEvents()
-        Assert.Equal({"ALAMI", "BENNANI", "CHAKIR", Nothing}, From r In grille.Rows.Cast(Of DataGridViewRow)() Select r.Cells(6).Value)
+        Assert.Equal({"ALAMI", "BENNANI", "CHAKIR"}, From r In grille.Rows.Cast(Of DataGridViewRow)() Select r.Cells(6).Value)
         ' What a user does: click a cell and type, select a row and delete it, add a row and type in it.
         grille.CurrentCell = grille.Rows(2).Cells(6)
         grille.CurrentCell.Value = "CHAKIR SAID"
