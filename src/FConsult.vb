@@ -52,7 +52,8 @@ Public Class FConsult
         dta1.Fill(dts1, "Bureau")
         dtt1 = dts1.Tables("Bureau")
         nbnb = dtt1.Rows.Count
-        ' Only the first Bureau row gets the count.
+        ' Only the first Bureau row gets the count; a Bureau left without its row gets it back.
+        If nbnb = 0 Then dtt1.Rows.Add(dtt1.NewRow)
         dtt1.Rows(0).Item("NbreS") = idd
         If dtt1.Rows.Count < 0 Then
             dtt1.Rows(0).Item("NbreS") = 0

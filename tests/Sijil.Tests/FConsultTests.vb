@@ -28,4 +28,17 @@ Public Class FConsultTests
         Montrer(Sijil.My.MyProject.Forms.Fajout)
         Assert.Equal("4", Sijil.My.MyProject.Forms.Fajout.TNum.Text)
     End Sub
+
+    <Fact>
+    Public Sub Enregistrer_SansLigneBureau_LaRemet()
+        Nouvelle("Sijil.mdb", "Sijil.sql")
+        Executer("Sijil.mdb", "delete from Bureau")
+        Executer("Sijil.mdb", "insert into Sijil (Ordre, DateO, Nom, Montant) values (7, @p0, 'ALAMI', 100)", Today)
+        Dim f = Sijil.My.MyProject.Forms.FConsult
+        Montrer(f)
+        f.SijilBindingNavigatorSaveItem.PerformClick()
+        Assert.False(f.Visible)
+        Assert.Equal(1L, Lire("Sijil.mdb", "select Ordre from Sijil").Rows(0)(0))
+        Assert.Equal(1L, Lire("Sijil.mdb", "select NbreS from Bureau").Rows(0)(0))
+    End Sub
 End Class
