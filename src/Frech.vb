@@ -38,9 +38,8 @@ Public Class FRech
         xsearch = ""
         xsearch = UCase(Text1.Text)
         ' Results are cleared only here. This block must run before the earlier-year and Achat
-        ' blocks, which only append. If the current year has no Vente rows, nothing is cleared and
-        ' the later blocks add to the previous search's lines.
-        If (xsearch <> "") And (c > 0) Then
+        ' blocks, which only append. It clears even when the current year has no Vente rows.
+        If xsearch <> "" Then
             List1.Items.Clear()
             List1.Items.Add("Nom et Prénom + Num Bordereau  +  Date  +  Montant en DH")
             List1.Items.Add("----------------------------------------------------------------------------------------")
@@ -200,7 +199,7 @@ Public Class FRech
         i = 0
         xCIN = ""
         xCIN = UCase(TextBox1.Text)
-        If (xCIN <> "") And (c > 0) Then
+        If xCIN <> "" Then
             List1.Items.Clear()
             List1.Items.Add("CIN  +  Nom et Prénom + Num Bordereau  +  Date  +  Montant en DH")
             List1.Items.Add("----------------------------------------------------------------------------------------")

@@ -41,4 +41,16 @@ Public Class FRechTests
         Assert.Equal({"BENALI AHMED", "ZAHRA"}, Colonne(f.ListBox2))
         Assert.Equal({"1500.50", "07.00"}, Colonne(f.ListBox5))
     End Sub
+
+    <Fact>
+    Public Sub SansVenteCetteAnnee_UneRechercheRemplaceLaPrecedente()
+        Dim f = Archives()
+        Executer("ChangeG.mdb", "delete from Vente")
+        f.Text1.Text = "ben"
+        f.Text1.Text = "zah"
+        Assert.Equal({"ZAHRA"}, Colonne(f.ListBox2))
+        f.TextBox1.Text = "ab7"
+        f.TextBox1.Text = "ab9"
+        Assert.Equal({"AB999"}, Colonne(f.ListBox1))
+    End Sub
 End Class
