@@ -1,15 +1,20 @@
 Imports System.Data.OleDb
 Public Class Fajout
+    ' True when the form opens and after a save: only then does Activated reset the fields.
+    Private vider As Boolean = True
 
     ''' <summary>
-    ''' Activated fires each time the form regains focus, so the defaults, the proposed number and
-    ''' the cleared fields come back on every return, wiping any typed input.
+    ''' Activated fires each time the form regains focus, so the proposed number is read again on
+    ''' every return; the defaults and the cleared fields come back only when vider is set, so typed
+    ''' input stays.
     ''' </summary>
     Private Sub Fajout_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         ' remplir les champs par les valeurs par defaut 
-        RBachat.Checked = True
-        DateTimePicker1.Value = Today
-        TDate.Text = Today
+        If vider Then
+            RBachat.Checked = True
+            DateTimePicker1.Value = Today
+            TDate.Text = Today
+        End If
         'lire le dernier ordre 
         connect()
         sql = "select * from Bureau"
@@ -27,11 +32,14 @@ Public Class Fajout
         TNum.Text = NbreB
         ' vider les champs 
         dts1.Clear()
-        TCIN.Text = ""
-        TNom.Text = ""
-        TNatureB.Text = ""
-        Tremarques.Text = ""
-        TMontant.Text = ""
+        If vider Then
+            TCIN.Text = ""
+            TNom.Text = ""
+            TNatureB.Text = ""
+            Tremarques.Text = ""
+            TMontant.Text = ""
+        End If
+        vider = False
     End Sub
 
     Private Sub Fajout_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -43,6 +51,17 @@ Public Class Fajout
         Dim sn As String
         ' enregistrement des donnée 
         If TNom.Text <> "" And TMontant.Text <> "" Then
+            ' A date or an amount that can't be read is refused with a message, and nothing is saved.
+            If Not IsDate(TDate.Text) Then
+                MsgBox("Date invalide !")
+                Exit Sub
+            End If
+            ' The amount takes a comma or a point before its decimals: "150,75" gives 150.75.
+            Dim montant As Double
+            If Not Double.TryParse(Replace(TMontant.Text, ",", "."), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, montant) Then
+                MsgBox("Montant invalide !")
+                Exit Sub
+            End If
             connect()
             ' connexion a la base de données 
             sql = "select * from Sijil"
@@ -67,8 +86,7 @@ Public Class Fajout
             dtr("Ordre") = NbreB
             dtr("DateO") = DateValue(TDate.Text)
             dtr("Nom") = TNom.Text
-            ' Val keeps only the leading number: "150abc" gives 150, "abc" gives 0.
-            dtr("Montant") = Val(TMontant.Text)
+            dtr("Montant") = montant
             dtr("Nature") = TNatureB.Text
             dtr("CodeNat") = sn
             dtr("Natbenif") = ""
@@ -99,6 +117,7 @@ Public Class Fajout
             ' message d'information
             MsgBox("c'est enregistré !")
             ' Under Mono the form gets no Activated when the message closes: propose the next entry here.
+            vider = True
             Fajout_Activated(Me, EventArgs.Empty)
         End If
 

@@ -21,6 +21,8 @@ Public Class FajoutTests
         f.TCIN.Text = "CD456"
         f.TNatureB.Text = "Voyage"
         f.TMontant.Text = "300"
+        ' The user goes to another window and comes back: what was typed stays.
+        Montrer(f)
         Messages(Sub() f.Button1.PerformClick())
         Dim t = Lire("Sijil.mdb", "select Ordre, DateO, Nom, Montant, Nature, CodeNat, CIN from Sijil order by Ordre")
         Assert.Equal(2, t.Rows.Count)
@@ -38,5 +40,23 @@ Public Class FajoutTests
         Assert.Empty(Messages(Sub() f.Button1.PerformClick()))
         Assert.Equal(0, Lire("Sijil.mdb", "select * from Sijil").Rows.Count)
         Assert.Equal(0L, Lire("Sijil.mdb", "select NbreS from Bureau").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub DateOuMontantIllisible_Refuse_MontantAVirgule_Lu()
+        Nouvelle("Sijil.mdb", "Sijil.sql")
+        Dim f = Sijil.My.MyProject.Forms.Fajout
+        Montrer(f)
+        f.TNom.Text = "KARIMI"
+        f.TMontant.Text = "150,75"
+        f.TDate.Text = "32/13/2026"
+        Assert.Contains("Date invalide !", Messages(Sub() f.Button1.PerformClick()))
+        f.TDate.Text = CStr(Today)
+        f.TMontant.Text = "abc"
+        Assert.Contains("Montant invalide !", Messages(Sub() f.Button1.PerformClick()))
+        Assert.Equal(0, Lire("Sijil.mdb", "select * from Sijil").Rows.Count)
+        f.TMontant.Text = "150,75"
+        Assert.Contains("c'est enregistré !", Messages(Sub() f.Button1.PerformClick()))
+        Assert.Equal(150.75, Lire("Sijil.mdb", "select Montant from Sijil").Rows(0)(0))
     End Sub
 End Class
