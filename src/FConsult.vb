@@ -62,6 +62,7 @@ Public Class FConsult
         dta1.Update(dts1, "Bureau")
         dts1.Clear()
         '***********************************************
-        Me.Hide()
+        ' Closed, not hidden: a hidden form gets no Load when shown again, so the next معاينة would show the old rows.
+        Me.Close()
     End Sub
 End Class

@@ -27,6 +27,10 @@ Public Class FConsultTests
         Assert.Equal(3L, Lire("Sijil.mdb", "select NbreS from Bureau").Rows(0)(0))
         Montrer(Sijil.My.MyProject.Forms.Fajout)
         Assert.Equal("4", Sijil.My.MyProject.Forms.Fajout.TNum.Text)
+        ' The next معاينة shows the register as it was saved.
+        Sijil.My.MyProject.Forms.Fmenu.معاينةToolStripMenuItem.PerformClick()
+        Application.DoEvents()
+        Assert.Equal({"1 BENNANI", "2 CHAKIR SAID", "3 DRISSI"}, From r In Sijil.My.MyProject.Forms.FConsult.SijilDataGridView.Rows.Cast(Of DataGridViewRow)() Select r.Cells(1).Value & " " & r.Cells(6).Value)
     End Sub
 
     <Fact>
