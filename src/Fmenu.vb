@@ -31,7 +31,7 @@ Public Class Fmenu
             Exit Sub
         End If
         ClientGrt = True
-        connect17A()
+        connectG()
         sql = "select * from Etablis "
         ' Fill appends to an existing table, so clearing first keeps stale rows out of index 0.
         dts1.Clear()
@@ -79,9 +79,9 @@ Public Class Fmenu
     Private Sub FicheClientsHabituelsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FicheClientsHabituelsToolStripMenuItem.Click
         FCH.Show()
         Exit Sub
-        connect17A()
+        connectG()
         On Error Resume Next
-        connect17A()
+        connectG()
         sql = "select * from Etablis"
         dts1.Clear()
         cmd1 = New OleDb.OleDbCommand(sql)

@@ -20,7 +20,7 @@ Public Class FRech
         ' opened, or a bad row, adds nothing and raises no error, so a failure here shows only as
         ' missing lines.
         On Error Resume Next
-        connect17A()
+        connectG()
         ' Rows with an empty CNI never reach the list, even in a name search.
         sql = "select * from Vente where CNI <> '' "
         ' Fill appends to an existing table. Clearing first keeps dtt1 to this query's rows only.
@@ -76,10 +76,10 @@ Public Class FRech
         yde = 0
         For xdan = 1 To 5
             ' If the current year is Y, this reads Y-1 down to Y-5. The current year itself comes
-            ' from connect17A above.
+            ' from connectG above.
             yde = Year(Today) - xdan
-            connect18(yde)
-            ' trouve is read right after connect18. Only years for which it is True are queried;
+            connectArchive(yde)
+            ' trouve is read right after connectArchive. Only years for which it is True are queried;
             ' the others are skipped silently.
             If trouve = True Then
                 sql = "select * from Vente where CNI <> '' "
@@ -116,8 +116,8 @@ Public Class FRech
         dts1.Clear()
         cmd1 = New OleDbCommand(sql)
         dta1 = New OleDbDataAdapter(cmd1)
-        ' Unlike RechCC, connect17A is not called again before this query. It runs on whatever cnx
-        ' holds after the five connect18 calls.
+        ' Unlike RechCC, connectG is not called again before this query. It runs on whatever cnx
+        ' holds after the five connectArchive calls.
         cmd1.Connection = cnx
         dta1.Fill(dts1, "Achat")
         dtt1 = dts1.Tables("Achat")
@@ -146,7 +146,7 @@ Public Class FRech
         yde = 0
         For xdan = 1 To 5
             yde = Year(Today) - xdan
-            connect18(yde)
+            connectArchive(yde)
             If trouve = True Then
                 sql = "select * from Achat where Autorite <> '' "
                 dts1.Clear()
@@ -185,7 +185,7 @@ Public Class FRech
     Public Sub RechCC()
         On Error Resume Next
 
-        connect17A()
+        connectG()
         sql = "select * from Vente where CNI <> '' "
         dts1.Clear()
         cmd1 = New OleDbCommand(sql)
@@ -231,7 +231,7 @@ Public Class FRech
         yyde = 0
         For xdana = 1 To 5
             yyde = Year(Today) - xdana
-            connect18(yyde)
+            connectArchive(yyde)
             If trouve = True Then
                 sql = "select * from Vente where CNI <> '' "
                 dts1.Clear()
@@ -262,7 +262,7 @@ Public Class FRech
             End If
         Next
         ' ACHAT 
-        connect17A()
+        connectG()
         ' Achat is filtered on Autorite, and that column fills the CIN column for purchases.
         sql = "select * from Achat where Autorite <> '' "
         dts1.Clear()
@@ -298,7 +298,7 @@ Public Class FRech
         yyde = 0
         For xdana = 1 To 5
             yyde = Year(Today) - xdana
-            connect18(yyde)
+            connectArchive(yyde)
             If trouve = True Then
                 sql = "select * from Achat where Autorite <> '' "
                 dts1.Clear()

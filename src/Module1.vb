@@ -39,8 +39,8 @@ Module Module1
         cnx.Open()
     End Sub
 
-    Sub connectAncien(ByVal ss As Object)
-        xan = ss
+    Sub connectAncien(ByVal annee As Object)
+        xan = annee
         ' Opens StartupPath\<xan>\ChangeG.mdb, for example xan = 2018 gives ...\2018\ChangeG.mdb,
         ' with no existence check.
         conn = "provider = microsoft.jet.oledb.4.0 ; data source =" & Application.StartupPath & "\" & xan & "\ChangeG.mdb"
@@ -49,16 +49,8 @@ Module Module1
         cnx.Open()
     End Sub
 
-    Sub connect17A()
-        conn = "provider = microsoft.jet.oledb.4.0 ; data source = " & Application.StartupPath & "\ChangeG.mdb;"
-        cnx = New OleDbConnection
-        cnx.ConnectionString = conn
-        cnx.Open()
-
-    End Sub
-
-    Sub connect18(ByVal dd As Object)
-        xan = dd
+    Sub connectArchive(ByVal annee As Object)
+        xan = annee
         Dim b As String = ""
         trouve = False
         ' Dir returns an empty string when the file is absent, so trouve tells callers whether the
