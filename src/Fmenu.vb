@@ -20,7 +20,7 @@ Public Class Fmenu
     ''' Runs once when the menu loads. ClientGrt starts False and becomes True only when ChangeG.mdb
     ''' sits in the startup folder; the archive search checks it later.
     ''' </summary>
-    Private Sub sijil_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Fmenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ClientGrt = False
         Dim k As String = Application.StartupPath & "\ChangeG.mdb"
         Dim f1 As String = ""

@@ -524,7 +524,7 @@ Public Class FRech
 
     End Sub
 
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB3.CheckedChanged
+    Private Sub RB3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB3.CheckedChanged
     End Sub
 
     Private Sub RB2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB2.CheckedChanged
@@ -535,7 +535,7 @@ Public Class FRech
 
     End Sub
 
-    Private Sub ComboBox1_ClientSizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CB1.ClientSizeChanged
+    Private Sub CB1_ClientSizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CB1.ClientSizeChanged
         Tan.Text = CB1.Text
     End Sub
 
@@ -543,11 +543,11 @@ Public Class FRech
     ''' All three CB1 handlers copy the chosen year into Tan, and Tan_TextChanged then updates
     ''' xannée.
     ''' </summary>
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB1.SelectedIndexChanged
+    Private Sub CB1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB1.SelectedIndexChanged
         Tan.Text = CB1.SelectedItem
     End Sub
 
-    Private Sub ComboBox1_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB1.SelectedValueChanged
+    Private Sub CB1_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB1.SelectedValueChanged
         Tan.Text = CB1.Text
     End Sub
 
