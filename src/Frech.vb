@@ -559,7 +559,8 @@ Public Class FRech
     End Sub
 
     ''' <summary>
-    ''' CB1 is enabled only when connectAncien sets trouve. Nothing here disables it again.
+    ''' CB1 is enabled only when trouve is True. connectAncien doesn't set it, so it holds the last
+    ''' connectArchive's answer. Nothing here disables CB1 again.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
         connectAncien(Val(Tan.Text))
